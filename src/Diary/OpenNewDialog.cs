@@ -50,7 +50,7 @@ namespace Diary
 			closeButton.Text = "Cancel";
 			closeButton.Location = new Point(240,30);
 			closeButton.FlatStyle = FlatStyle.Popup;
-			closeButton = closeButton;
+			CancelButton = closeButton;
 			Controls.Add(closeButton);
 		}
 
