@@ -150,13 +150,13 @@ namespace Diary
 		/// </summary>
 		internal bool OpenDiary(string fileName)
 		{
+			Data read = null;
 			string pw = null;
-			while (true)
+			while (read == null)
 			{
 				try
 				{
-					SetDiary(fileName, ReadDiary(fileName, pw), pw);
-					return true;
+					read = ReadDiary(fileName, pw);
 				}
 				catch (Exception)
 				{
@@ -170,6 +170,8 @@ namespace Diary
 						return false;
 				}
 			}
+			SetDiary(fileName, read, pw);
+			return true;
 		}
 
 		/// <summary>

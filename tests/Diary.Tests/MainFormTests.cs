@@ -31,10 +31,12 @@ namespace Diary.Tests
 		{
 			MainForm form = new MainForm();
 			ArrayList entries = new ArrayList();
-			entries.Add(new Entry("2020-01-02", @"{\rtf1 old}", "p1.jpg", "p2.jpg", "p3.jpg"));
+			entries.Add(new Entry(Today(form), @"{\rtf1 old}", "p1.jpg", "p2.jpg", "p3.jpg"));
+			entries.Add(new Entry("2020-01-02", @"{\rtf1 other}", null, null, null));
 			ArrayList pictures = new ArrayList();
 			pictures.Add("p1.jpg");
 			form.SetDiary(file, new Data(entries, pictures), null);
+			Assert.Equal("old", form.editor.Text);
 			form.editor.Text = "today";
 			form.Save();
 
@@ -42,11 +44,10 @@ namespace Diary.Tests
 			Assert.True(other.OpenDiary(file));
 			Assert.Equal("today", other.editor.Text);
 			Data data = MainForm.ReadDiary(file, null);
-			Assert.Equal(2, data.Entries.Count);
-			Entry old = (Entry) data.Entries[0];
-			Assert.Equal(new string[] { "2020-01-02", @"{\rtf1 old}", "p1.jpg", "p2.jpg", "p3.jpg" },
-				new string[] { old.Date, old.Text, old.P1, old.P2, old.P3 });
-			Assert.Equal(Today(form), ((Entry) data.Entries[1]).Date);
+			Entry shown = (Entry) data.Entries[0];
+			Assert.Equal(new string[] { Today(form), "p1.jpg", "p2.jpg", "p3.jpg" },
+				new string[] { shown.Date, shown.P1, shown.P2, shown.P3 });
+			Assert.Equal(@"{\rtf1 other}", ((Entry) data.Entries[1]).Text);
 			Assert.Equal(new object[] { "p1.jpg" }, data.Pictures.ToArray());
 		}
 
