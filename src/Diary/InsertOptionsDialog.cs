@@ -265,7 +265,9 @@ namespace Diary
 			{
 				insertFontName = fontDropDown.SelectedItem.ToString();
 				insertFontSize = Convert.ToByte(fontSizeDropDown.SelectedItem.ToString());
+				Font oldFont = font;
 				font = new Font(insertFontName,insertFontSize,fontStyle);
+				if (oldFont!=null) oldFont.Dispose();
 				Invalidate();
 			}
 			catch {}
@@ -278,7 +280,9 @@ namespace Diary
 			{
 				insertFontName = fontDropDown.SelectedItem.ToString();
 				insertFontSize = Convert.ToByte(fontSizeDropDown.SelectedItem.ToString());
+				Font oldFont = font;
 				font = new Font(insertFontName,insertFontSize,fontStyle);
+				if (oldFont!=null) oldFont.Dispose();
 				Invalidate();
 			}
 			catch {}
@@ -305,6 +309,8 @@ namespace Diary
 				g.DrawString (fontPanel.Text, font, sbrush, (int)(middle.X-size.Width/2), (int)(middle.Y-size.Height/2));
 			}
 			catch {}
+			sbrush.Dispose();
+			g.Dispose();
 		}
 
 		private void okButton_Click(Object sender, EventArgs e)
@@ -345,7 +351,9 @@ namespace Diary
 			{
 				insertFontName = fontDropDown.SelectedItem.ToString();
 				insertFontSize = Convert.ToByte(fontSizeDropDown.SelectedItem.ToString());
+				Font oldFont = font;
 				font = new Font(insertFontName,insertFontSize,fontStyle);
+				if (oldFont!=null) oldFont.Dispose();
 				Invalidate();
 			}
 			catch {}
@@ -355,7 +363,7 @@ namespace Diary
 		{
 			ColorButton cb = (ColorButton)sender;
 			Point p = new Point(cb.Left, cb.Top+cb.Height);
-			p = PointToScreen(p);
+			p = cb.Parent.PointToScreen(p);
 
 			ColorPaletteDialog cpd = new ColorPaletteDialog(p.X,p.Y);
 			cpd.ShowDialog();
@@ -375,6 +383,13 @@ namespace Diary
 		private void Ticker(Object sender, EventArgs e)
 		{
 			
+		}
+
+		protected override void Dispose(bool disposing)
+		{
+			if (disposing)
+				timer.Dispose();
+			base.Dispose(disposing);
 		}
 	}
 }

@@ -34,6 +34,7 @@ namespace Diary
 			textBox2.Location = new Point(120, 30);
 			textBox2.TextChanged += new EventHandler(TextBox_Changed);
 			textBox1.Width = textBox2.Width = 100;
+			textBox1.PasswordChar = textBox2.PasswordChar = '*';
 			this.Controls.Add(textBox1);
 			this.Controls.Add(textBox2);
 

@@ -36,6 +36,7 @@ namespace Diary
 			// edit controls
 			textBox1.Location = new Point(12, 55);
 			textBox1.Width = 100;
+			textBox1.PasswordChar = '*';
 			this.Controls.Add(textBox1);
 
 			label1.Location = new Point(10, 10);

@@ -218,7 +218,7 @@ namespace Diary
 			// font from the handlers, if any, stays in use.
 			try
 			{
-				this.font = new Font(standardFontName, standardFontSize);
+				this.font = new Font(this.standardFontName, this.standardFontSize);
 			}
 			catch
 			{
@@ -288,7 +288,9 @@ namespace Diary
 				standardFontName 	= fontDropDown.SelectedItem.ToString();
 				// Every listed size is at most 72, so it fits the byte conversion.
 				standardFontSize 	= Convert.ToByte(fontSizeDropDown.SelectedItem.ToString());
+				Font oldFont = font;
 				font = new Font(standardFontName, standardFontSize);
+				if (oldFont!=null) oldFont.Dispose();
 				Invalidate();	
 			}
 			catch
@@ -302,7 +304,9 @@ namespace Diary
 			{
 				standardFontName 	= fontDropDown.SelectedItem.ToString();
 				standardFontSize 	= Convert.ToByte(fontSizeDropDown.SelectedItem.ToString());
+				Font oldFont = font;
 				font = new Font(standardFontName, standardFontSize);
+				if (oldFont!=null) oldFont.Dispose();
 				Invalidate();	
 			}
 			catch
@@ -327,6 +331,8 @@ namespace Diary
 				g.DrawString(fontPanel.Text, font, text_brush, (int)(pos.X-realSize.Width/2), (int)(pos.Y-realSize.Height/2));
 			}
 			catch {}
+			text_brush.Dispose();
+			g.Dispose();
 		}
 		
 
@@ -361,6 +367,7 @@ namespace Diary
 				{
 					checkBox2.Checked=false;
 				}
+				dlg.Dispose();
 			}
 		}
 
@@ -373,7 +380,7 @@ namespace Diary
 			ColorButton button = (ColorButton) sender;
 
 			Point pos = new Point(button.Left, button.Top + button.Height);
-			pos = PointToScreen(pos);
+			pos = button.Parent.PointToScreen(pos);
 
 			ColorPaletteDialog dlg = new ColorPaletteDialog(pos.X, pos.Y);
 			dlg.ShowDialog();

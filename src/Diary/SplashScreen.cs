@@ -112,7 +112,10 @@ namespace Diary
 				// 7000/25 = 280 otherwise.
 				opa-=0.025;
 				if (opa<0.0)
+				{
+					opaTimer.Dispose();
 					Close();
+				}
 			}
 			Opacity=opa;
 

@@ -53,6 +53,7 @@ namespace Diary.Tests
 			});
 			Assert.Equal(DialogResult.OK, result);
 			Assert.Equal("secret", dlg.password);
+			Assert.Equal('*', Ui.Field<TextBox>(dlg, "textBox1").PasswordChar);
 		}
 
 		[Fact]
@@ -67,6 +68,8 @@ namespace Diary.Tests
 			});
 			Assert.Equal(DialogResult.OK, result);
 			Assert.Equal("abcd", dlg.password);
+			Assert.Equal('*', Ui.Field<TextBox>(dlg, "textBox1").PasswordChar);
+			Assert.Equal('*', Ui.Field<TextBox>(dlg, "textBox2").PasswordChar);
 		}
 
 		[Fact]
