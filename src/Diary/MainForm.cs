@@ -106,20 +106,20 @@ namespace Diary
 
 		/// <summary>
 		/// Asks Open or New until a diary is opened or made. A cancelled file dialog brings the
-		/// chooser back. With status true the chooser has Cancel, which keeps the current diary.
+		/// chooser back. With showCancel true the chooser has Cancel, which keeps the current diary.
 		/// </summary>
-		private void OpenOrNew(bool status)
+		private void OpenOrNew(bool showCancel)
 		{
 			while (true)
 			{
 				OpenNewDialog dlg = new OpenNewDialog();
-				dlg.Status = status;
+				dlg.ShowCancel = showCancel;
 				dlg.ShowDialog();
 				int result = dlg.result;
 				dlg.Dispose();
 				if (result == 0)
 				{
-					if (status)
+					if (showCancel)
 						return;
 					continue;
 				}

@@ -58,7 +58,7 @@ namespace Diary
 		/// Write-only switch for the Cancel button. A width of 367 fits all three 100-px buttons
 		/// (right edge 340). A width of 257 fits only Open and New (right edge 230).
 		/// </summary>
-		public bool Status
+		public bool ShowCancel
 		{
 			set
 			{

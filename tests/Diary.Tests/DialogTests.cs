@@ -90,26 +90,26 @@ namespace Diary.Tests
 		public void OpenNewDialogReportsOpenAndNew()
 		{
 			OpenNewDialog open = new OpenNewDialog();
-			open.Status = false;
+			open.ShowCancel = false;
 			Ui.ShowModal(open, d => Ui.Click(Ui.Field<Button>(d, "openButton")));
 			Assert.Equal(1, open.result);
 			OpenNewDialog create = new OpenNewDialog();
-			create.Status = false;
+			create.ShowCancel = false;
 			Ui.ShowModal(create, d => Ui.Click(Ui.Field<Button>(d, "newButton")));
 			Assert.Equal(2, create.result);
 		}
 
 		[Fact]
-		public void OpenNewDialogOffersCancelOnlyWithStatusTrue()
+		public void OpenNewDialogOffersCancelOnlyWithShowCancel()
 		{
 			bool shown = true;
 			OpenNewDialog without = new OpenNewDialog();
-			without.Status = false;
+			without.ShowCancel = false;
 			Ui.ShowModal(without, d => shown = Ui.Field<Button>(d, "closeButton").Visible);
 			Assert.False(shown);
 
 			OpenNewDialog with = new OpenNewDialog();
-			with.Status = true;
+			with.ShowCancel = true;
 			DialogResult result = Ui.ShowModal(with, d =>
 			{
 				shown = Ui.Field<Button>(d, "closeButton").Visible;
