@@ -63,10 +63,9 @@ namespace Diary
 			// Images come from the embedded resource set named "res". "ok" is the icon beside the
 			// OK text and "background" is the window image.
 			ResourceManager rm = new ResourceManager("res", this.GetType().Assembly);
-			Image highlight = (Image)rm.GetObject("ok");
 			BackgroundImage = (Image)rm.GetObject("background");
 			
-			button.Image = highlight;
+			button.Image = (Image)rm.GetObject("ok");
 			button.Size = new Size(100,32);
 			button.Location = new Point(175,140);
 			button.FlatStyle = FlatStyle.Popup;

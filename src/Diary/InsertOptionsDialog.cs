@@ -186,7 +186,7 @@ namespace Diary
 
 			// FontStyle is a flag set and Regular is 0, so unchosen parts drop out of the OR. For
 			// example, bold plus underline gives Bold|Underline.
-			FontStyle fs1 = new FontStyle(), fs2 = new FontStyle(), fs3 = new FontStyle();
+			FontStyle fs1, fs2, fs3;
 			fs1 = fs2 = fs3 = FontStyle.Regular;
 			if(bold)
 			{
@@ -250,10 +250,8 @@ namespace Diary
 
 			// FindString matches the first item that begins with the text. It returns -1 when none
 			// does, which leaves the box unselected.
-			int index = fontDropDown.FindString (insertFontName);
-			fontDropDown.SelectedIndex = index;
-			int indexSize = fontSizeDropDown.FindString (Convert.ToString(insertFontSize));
-			fontSizeDropDown.SelectedIndex = indexSize;
+			fontDropDown.SelectedIndex = fontDropDown.FindString (insertFontName);
+			fontSizeDropDown.SelectedIndex = fontSizeDropDown.FindString (Convert.ToString(insertFontSize));
 		}
 
 		private void fontDropDown_SelectionChanged(Object sender, EventArgs e)
@@ -298,7 +296,6 @@ namespace Diary
 			// bgColor only backs the preview and is not changed in this dialog.
 			g.Clear (bgColor);
 
-			Rectangle rect = fontPanel.ClientRectangle;
 			SizeF size = g.MeasureString (fontPanel.Text, font);
 			Point middle = new Point (fontPanel.Width/2, fontPanel.Height/2);
 			
@@ -325,7 +322,7 @@ namespace Diary
 		/// </summary>
 		private void FontProperties_Clicked(Object sender, EventArgs e)
 		{
-			FontStyle fs1 = new FontStyle(), fs2 = new FontStyle(), fs3 = new FontStyle();
+			FontStyle fs1, fs2, fs3;
 			fs1 = fs2 = fs3 = FontStyle.Regular;
 			if(checkBox1.Checked)
 			{

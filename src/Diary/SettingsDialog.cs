@@ -118,7 +118,6 @@ namespace Diary
 			groupBox3.Controls.Add(saveDropDown);
 
 			// textboxes
-			textBox1 = new TextBox();
 			textBox1.TabStop 	= false;
 			textBox1.Location 	= new Point(20, 30);
 			textBox1.Size 		= new Size(200, 80);
@@ -270,10 +269,8 @@ namespace Diary
 			// FindString matches the first item that starts with the text, ignoring case. A stored
 			// size of 1 would select "10". No match returns -1, which leaves the box without a
 			// selection.
-			int ind1 = fontDropDown.FindString(standardFontName);
-			fontDropDown.SelectedIndex = ind1;
-			int ind2 = fontSizeDropDown.FindString(Convert.ToString(standardFontSize));
-			fontSizeDropDown.SelectedIndex = ind2;		
+			fontDropDown.SelectedIndex = fontDropDown.FindString(standardFontName);
+			fontSizeDropDown.SelectedIndex = fontSizeDropDown.FindString(Convert.ToString(standardFontSize));		
 		}
 
 
@@ -322,7 +319,6 @@ namespace Diary
 		{
 			Graphics g = fontPanel.CreateGraphics();
 			g.Clear(bgColor);
-			Rectangle area = fontPanel.ClientRectangle;
 			SizeF realSize = g.MeasureString(fontPanel.Text, font);
 			Point pos = new Point(fontPanel.Width/2, fontPanel.Height/2);
 			SolidBrush text_brush = new SolidBrush(textColor);

@@ -38,8 +38,6 @@ namespace Diary
 			ShowInTaskbar = false;
 			TopMost = true;
 			Opacity = opa;
-			ShowInTaskbar = false;
-			TopMost = true;
 			this.CenterToScreen();
 			
 			label1.Location = new Point(263,5); label1.Text = "v1.07";									Controls.Add(label1);
